@@ -51,6 +51,13 @@ Public Class FrmHangmanTests
     End Sub
 
     <Fact>
+    Public Sub GuessLetter_TakesTheLettersIToZ()
+        Choose("O")
+        Click("btnCheck")
+        Assert.Equal("*O***", Find("lblDisplayWord").Text)
+    End Sub
+
+    <Fact>
     Public Sub GuessLetter_LeavesTheWordWithNoLetterChosenOrOneNotInIt()
         Click("btnCheck")
         Assert.Equal("*****", Find("lblDisplayWord").Text)
