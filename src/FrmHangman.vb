@@ -41,7 +41,6 @@ Public Class FrmHangman
         btnCheck.Enabled = True
 
         Try
-            MsgBox(Words(RoundCounter))
             ' Uppercased so the case-sensitive IndexOf matches the uppercase radio button
             ' captions.
             Words(RoundCounter) = Words(RoundCounter).Trim().ToUpper()

@@ -6,16 +6,20 @@ Public Class FrmHangmanTests
 
     Private ReadOnly Game As New FrmHangman
     Private WithEvents MessageCloser As New Timer With {.Interval = 50}
+    Private MessagesClosed As Integer = 0
 
     Public Sub New()
         MessageCloser.Start()
-        ' Load shows the first word's message and then the word as asterisks.
+        ' Load shows the first word as asterisks.
         Game.Show()
     End Sub
 
     Private Sub MessageCloser_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles MessageCloser.Tick
         For Each OpenForm As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            If OpenForm IsNot Game Then OpenForm.Close()
+            If OpenForm IsNot Game Then
+                OpenForm.Close()
+                MessagesClosed = MessagesClosed + 1
+            End If
         Next
     End Sub
 
@@ -39,6 +43,8 @@ Public Class FrmHangmanTests
     <Fact>
     Public Sub Load_ShowsOneAsteriskALetterOfTheFirstWord()
         Assert.Equal("*****", Find("lblDisplayWord").Text)
+        ' No message gives the word away before the guessing starts.
+        Assert.Equal(0, MessagesClosed)
     End Sub
 
     <Fact>
