@@ -11,10 +11,10 @@ Public Class FrmHangman
     Private Sub FrmHangman_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         Dim RadioButtonCounter As Integer
         For RadioButtonCounter = 0 To grbLetters.Controls.Count - 1
-            Dim radLetterButtons As RadioButton
+            Dim radLetterButton As RadioButton
             ' Every control in grbLetters must be a RadioButton for this assignment to work.
-            radLetterButtons = grbLetters.Controls.Item(RadioButtonCounter)
-            radLetterButtons.Checked = False
+            radLetterButton = grbLetters.Controls.Item(RadioButtonCounter)
+            radLetterButton.Checked = False
         Next
         LetterGuessed = ""
 
@@ -31,10 +31,10 @@ Public Class FrmHangman
         Dim RadioButtonCounter As Integer
 
         For RadioButtonCounter = 0 To grbLetters.Controls.Count - 1
-            Dim radLetterButtons As RadioButton
-            radLetterButtons = grbLetters.Controls.Item(RadioButtonCounter)
-            radLetterButtons.Checked = False
-            radLetterButtons.Enabled = True
+            Dim radLetterButton As RadioButton
+            radLetterButton = grbLetters.Controls.Item(RadioButtonCounter)
+            radLetterButton.Checked = False
+            radLetterButton.Enabled = True
         Next
 
         LetterGuessed = ""
@@ -81,11 +81,11 @@ Public Class FrmHangman
             Dim RadioButtonCounter As Integer
 
             For RadioButtonCounter = 0 To grbLetters.Controls.Count - 1
-                Dim radLetterButtons As RadioButton
-                radLetterButtons = grbLetters.Controls.Item(RadioButtonCounter)
-                If radLetterButtons.Text.Trim().ToUpper() = LetterGuessed.Trim().ToUpper() Then
-                    radLetterButtons.Enabled = False
-                    radLetterButtons.Checked = False
+                Dim radLetterButton As RadioButton
+                radLetterButton = grbLetters.Controls.Item(RadioButtonCounter)
+                If radLetterButton.Text.Trim().ToUpper() = LetterGuessed.Trim().ToUpper() Then
+                    radLetterButton.Enabled = False
+                    radLetterButton.Checked = False
                 End If
             Next
         End If
