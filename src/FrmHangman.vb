@@ -92,7 +92,7 @@ Public Class FrmHangman
 
     End Sub
 
-    Private Sub radA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radA.Click, radB.Click, radC.Click, radD.Click, radE.Click, radF.Click, radG.Click, radH.Click, radI.Click, radJ.Click, radK.Click, radL.Click, radM.Click, radN.Click, radO.Click, radP.Click, radQ.Click, radR.Click, radS.Click, radT.Click, radU.Click, radV.Click, radW.Click, radX.Click, radY.Click, radZ.Click
+    Private Sub radLetter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radA.Click, radB.Click, radC.Click, radD.Click, radE.Click, radF.Click, radG.Click, radH.Click, radI.Click, radJ.Click, radK.Click, radL.Click, radM.Click, radN.Click, radO.Click, radP.Click, radQ.Click, radR.Click, radS.Click, radT.Click, radU.Click, radV.Click, radW.Click, radX.Click, radY.Click, radZ.Click
         LetterGuessed = sender.text
     End Sub
 
